@@ -1,0 +1,2 @@
+Partial Class slotsDataSet1
+End Class
