@@ -11,6 +11,26 @@ Partial Public Class Form1
     Dim SimulationCredits As Integer
 
     Dim LockFunctions As Boolean
+    'settings that Button32 saves and the running program reads
+    Dim LogResults As Boolean
+    Dim threshold_low As Integer
+    Dim threshold_high As Integer
+    Dim SpinBy As Integer
+    Dim ImmediatePay As Boolean
+    Dim Use_Nag As Boolean
+    Dim SimulationExpressMode As Boolean
+    Dim KeyboardButtons As Boolean
+    Dim OnScreenButtons As Boolean
+    Dim CheckHeartBeat As Boolean
+    Dim ComPortEnabled As Boolean
+    Dim ComLog As Boolean
+    Dim WhichComPort As String
+    Dim Heartbeat_Char As String
+    Dim HeartBeatInterval As Integer
+    Dim CoinAccepted_Char As String
+    Dim CoinEjected_Char As String
+    Dim HopperError_Char As String
+    Dim Item1Audio, Item2Audio, Item3Audio, Item4Audio, Item5Audio, Item6Audio, Item7Audio, Item8Audio, Item9Audio As String
 
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Timer4 As System.Windows.Forms.Timer

@@ -79,4 +79,37 @@ Partial Public Class Form1
 
 
     End Sub
+    ''' <summary>
+    ''' The chance that one spin shows the pay line: each reel's share of stops that hold its item,
+    ''' multiplied over the three reels, as the text the Probability labels show.
+    ''' </summary>
+    Private Function CalcProb(ByVal item1 As String, ByVal item2 As String, ByVal item3 As String) As String
+        Dim chance As Double = ReelChance(ReelCountBoxes(1), item1) * ReelChance(ReelCountBoxes(2), item2) * ReelChance(ReelCountBoxes(3), item3)
+        Return Format(chance * 100, "#.000") & "%"
+    End Function
+
+    Private Function ReelChance(ByVal counts() As ComboBox, ByVal item As String) As Double
+        Dim total As Integer
+        For Each count As ComboBox In counts
+            total += Val(count.Text)
+        Next
+        'any matches every stop; "-" is the blank item 0
+        If item = "any" Then Return 1
+        If total = 0 Then Return 0
+        Return Val(counts(CInt(Val(item))).Text) / total
+    End Function
+
+    ''' <summary>
+    ''' The Reel Setup boxes that hold how many stops of items 0 to 9 each reel has, as Button32 saves them.
+    ''' </summary>
+    Private Function ReelCountBoxes(ByVal reel As Integer) As ComboBox()
+        Select Case reel
+            Case 1
+                Return New ComboBox() {ComboBox1, ComboBox6, ComboBox9, ComboBox12, ComboBox15, ComboBox18, ComboBox21, ComboBox24, ComboBox27, ComboBox30}
+            Case 2
+                Return New ComboBox() {ComboBox2, ComboBox5, ComboBox8, ComboBox11, ComboBox14, ComboBox17, ComboBox20, ComboBox23, ComboBox26, ComboBox29}
+            Case Else
+                Return New ComboBox() {ComboBox3, ComboBox4, ComboBox7, ComboBox10, ComboBox13, ComboBox16, ComboBox19, ComboBox22, ComboBox25, ComboBox28}
+        End Select
+    End Function
 End Class
