@@ -299,6 +299,23 @@ Namespace slotsDataSet2TableAdapters
                 End If
             End Try
         End Function
+
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+
+        Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+
+        Private Sub InitAdapter()
+            Dim connection As New Global.System.Data.OleDb.OleDbConnection(Global.MyLucky7.My.MySettings.Default.slotsConnectionString)
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
+            Me._adapter.InsertCommand = Global.MyLucky7.slotsDataSetTableAdapters.settingsCommands.InsertCommand(connection, Array.FindAll(Global.MyLucky7.slotsDataSetTableAdapters.settingsCommands.Columns, Function(column) column <> "spin_speed"))
+        End Sub
     End Class
     
 End Namespace

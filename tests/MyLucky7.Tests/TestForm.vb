@@ -7,7 +7,33 @@ Imports System.Reflection
 ''' </summary>
 Public Module TestForm
 
+    Public ReadOnly Folder As String = IO.Path.GetDirectoryName(GetType(MyLucky7.Form1).Assembly.Location)
+
+    ''' <summary>Makes a new database from slots.sql at path (the program's slots.mdb when none is given).</summary>
+    Public Function FreshDatabase(Optional ByVal path As String = Nothing) As String
+        If path Is Nothing Then path = IO.Path.Combine(Folder, "slots.mdb")
+        IO.File.Delete(path)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & path)
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(IO.File.ReadAllText(IO.Path.Combine(Folder, "slots.sql")), connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>One value read back from the database at path.</summary>
+    Public Function Query(ByVal path As String, ByVal sql As String) As Object
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & path)
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     Public Function Start() As MyLucky7.Form1
+        FreshDatabase()
         Dim app As New MyLucky7.My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
         Dim form As MyLucky7.Form1 = app.GetType().GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app, Nothing)
