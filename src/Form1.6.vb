@@ -182,11 +182,11 @@ Partial Public Class Form1
 
 
         'save com port
-        WhichComPort = ComboBox24.Text
+        WhichComPort = ComboBox144.Text
         objcommand.CommandText = "UPDATE settings SET com_port=? WHERE id=1"
         ' OLE DB binds parameters by the position of each ? in the text, not by name, so
         ' "@com_port" is only a label. Any added ? needs its value added in the same order.
-        objcommand.Parameters.AddWithValue("@com_port", ComboBox24.Text)
+        objcommand.Parameters.AddWithValue("@com_port", ComboBox144.Text)
         objcommand.ExecuteNonQuery()
         ' The command is reused, so the parameter list is cleared here; otherwise the next
         ' statement would carry this value as an extra parameter.
@@ -1438,6 +1438,8 @@ Partial Public Class Form1
 
         ' All database work ends here; the steps below only switch the screen back to play.
         objconnection.Close()
+        'the reels follow the saved counts
+        BuildReels()
 
         TabControl1.Visible = False
         TabControl1.Enabled = False
@@ -1466,5 +1468,175 @@ Partial Public Class Form1
 
 
 #End Region 'clicks
+
+    ''' <summary>
+    ''' Reads the settings row with id=1 and the pay_chart rows from slots.mdb into the running globals
+    ''' and into the boxes Button32 saves from, so that a save right after stores the same values.
+    ''' </summary>
+    Private Sub LoadSettings()
+        'read program settings
+        Dim objconnection As New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
+        objconnection.Open()
+        Dim objcommand As New OleDbCommand("SELECT * FROM settings WHERE id=1", objconnection)
+        Dim objreader As OleDbDataReader = objcommand.ExecuteReader()
+        objreader.Read()
+
+        For reel As Integer = 1 To 3
+            Dim counts() As ComboBox = ReelCountBoxes(reel)
+            For item As Integer = 0 To 9
+                ShowValue(counts(item), objreader("reel" & reel & "_number_of_" & item))
+            Next
+        Next
+
+        MyTotalCredits = objreader("credits")
+        TextBox16.Text = objreader("total_hopper") & ""
+        TextBox23.Text = objreader("threshold_low") & ""
+        threshold_low = Val(TextBox23.Text)
+        TextBox24.Text = objreader("threshold_high") & ""
+        threshold_high = Val(TextBox24.Text)
+        TextBox17.Text = objreader("spin_factor") & ""
+        SpinBy = Val(TextBox17.Text)
+
+        CheckBox2.Checked = objreader("event_logging")
+        LogResults = CheckBox2.Checked
+        CheckBox22.Checked = objreader("immediate_pay")
+        ImmediatePay = CheckBox22.Checked
+        CheckBox20.Checked = objreader("use_nag")
+        Use_Nag = CheckBox20.Checked
+        CheckBox23.Checked = objreader("enable_keyboard")
+        KeyboardButtons = CheckBox23.Checked
+        CheckBox24.Checked = objreader("enable_buttons")
+        OnScreenButtons = CheckBox24.Checked
+        CheckBox1.Checked = objreader("monitor_hopper")
+        CheckHeartBeat = CheckBox1.Checked
+        CheckBox21.Checked = objreader("use_com_port")
+        ComPortEnabled = CheckBox21.Checked
+        CheckBox19.Checked = objreader("com_log")
+        ComLog = CheckBox19.Checked
+
+        Select Case objreader("mode") & ""
+            Case "S"
+                ShowValue(ComboBox136, "Simulation")
+                Label29.Text = "Simulation"
+            Case "E"
+                ShowValue(ComboBox136, "Simulation Express")
+                Label29.Text = "Simulation/Exp"
+            Case Else
+                ShowValue(ComboBox136, "Normal")
+                Label29.Text = "Normal"
+        End Select
+        SimulationMode = (ComboBox136.Text <> "Normal")
+        SimulationExpressMode = (ComboBox136.Text = "Simulation Express")
+
+        WhichComPort = objreader("com_port") & ""
+        ShowValue(ComboBox144, WhichComPort)
+        HeartBeatInterval = Val(objreader("heartbeat_interval") & "")
+        ShowValue(ComboBox145, HeartBeatInterval)
+        Heartbeat_Char = objreader("heartbeat_char") & ""
+        TextBox20.Text = Heartbeat_Char
+        CoinAccepted_Char = objreader("coin_inserted_char") & ""
+        TextBox21.Text = CoinAccepted_Char
+        CoinEjected_Char = objreader("coin_ejected_char") & ""
+        TextBox22.Text = CoinEjected_Char
+        HopperError_Char = objreader("hopper_error_char") & ""
+        TextBox1.Text = HopperError_Char
+
+        Dim audioBoxes() As ComboBox = ItemAudioBoxes()
+        For item As Integer = 1 To 9
+            ShowValue(audioBoxes(item - 1), objreader("item" & item & "_audio"))
+        Next
+        Item1Audio = ComboBox162.Text
+        Item2Audio = ComboBox164.Text
+        Item3Audio = ComboBox165.Text
+        Item4Audio = ComboBox166.Text
+        Item5Audio = ComboBox167.Text
+        Item6Audio = ComboBox168.Text
+        Item7Audio = ComboBox169.Text
+        Item8Audio = ComboBox170.Text
+        Item9Audio = ComboBox171.Text
+        objreader.Close()
+
+        'read pay chart
+        objcommand.CommandText = "SELECT * FROM pay_chart WHERE position BETWEEN 1 AND 16"
+        objreader = objcommand.ExecuteReader()
+        While objreader.Read()
+            Dim boxes() As Control = PayLineBoxes(objreader("position"))
+            For i As Integer = 0 To 2
+                ShowValue(boxes(i), ItemText(objreader("item" & (i + 1))))
+                ShowValue(boxes(i + 3), objreader("bet" & (i + 1)))
+            Next
+            ShowValue(boxes(6), objreader("percent_of_kitty"))
+            ShowValue(boxes(7), objreader("special_audio"))
+            CType(boxes(8), CheckBox).Checked = objreader("stop_play")
+        End While
+        objreader.Close()
+        objconnection.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Selects the value in a drop-down list box, adding it to the list when the list lacks it.
+    ''' </summary>
+    Private Sub ShowValue(ByVal box As ComboBox, ByVal value As Object)
+        Dim text As String = value & ""
+        If box.FindStringExact(text) < 0 Then box.Items.Add(text)
+        box.SelectedIndex = box.FindStringExact(text)
+    End Sub
+
+    'a stored pay-line item as the boxes show it: -1 any, 0 the blank
+    Private Function ItemText(ByVal item As Integer) As String
+        Select Case item
+            Case -1
+                Return "any"
+            Case 0
+                Return "-"
+            Case Else
+                Return CStr(item)
+        End Select
+    End Function
+
+    Private Function ItemAudioBoxes() As ComboBox()
+        Return New ComboBox() {ComboBox162, ComboBox164, ComboBox165, ComboBox166, ComboBox167, ComboBox168, ComboBox169, ComboBox170, ComboBox171}
+    End Function
+
+    ''' <summary>
+    ''' The Pay-Line Setup boxes of a position, as Button32 saves them: items 1 to 3, bet1 to bet3,
+    ''' the kitty %, the audio event and the stop-play check box.
+    ''' </summary>
+    Private Function PayLineBoxes(ByVal position As Integer) As Control()
+        Select Case position
+            Case 1
+                Return New Control() {ComboBox31, ComboBox32, ComboBox33, ComboBox34, ComboBox35, ComboBox36, ComboBox37, ComboBox146, CheckBox3}
+            Case 2
+                Return New Control() {ComboBox44, ComboBox43, ComboBox42, ComboBox41, ComboBox40, ComboBox39, ComboBox38, ComboBox147, CheckBox4}
+            Case 3
+                Return New Control() {ComboBox51, ComboBox50, ComboBox49, ComboBox48, ComboBox47, ComboBox46, ComboBox45, ComboBox148, CheckBox6}
+            Case 4
+                Return New Control() {ComboBox58, ComboBox57, ComboBox56, ComboBox55, ComboBox54, ComboBox53, ComboBox52, ComboBox149, CheckBox5}
+            Case 5
+                Return New Control() {ComboBox65, ComboBox64, ComboBox63, ComboBox62, ComboBox61, ComboBox60, ComboBox59, ComboBox153, CheckBox10}
+            Case 6
+                Return New Control() {ComboBox72, ComboBox71, ComboBox70, ComboBox69, ComboBox68, ComboBox67, ComboBox66, ComboBox152, CheckBox9}
+            Case 7
+                Return New Control() {ComboBox79, ComboBox78, ComboBox77, ComboBox76, ComboBox75, ComboBox74, ComboBox73, ComboBox151, CheckBox8}
+            Case 8
+                Return New Control() {ComboBox86, ComboBox85, ComboBox84, ComboBox83, ComboBox82, ComboBox81, ComboBox80, ComboBox150, CheckBox7}
+            Case 9
+                Return New Control() {ComboBox93, ComboBox92, ComboBox91, ComboBox90, ComboBox89, ComboBox88, ComboBox87, ComboBox157, CheckBox14}
+            Case 10
+                Return New Control() {ComboBox100, ComboBox99, ComboBox98, ComboBox97, ComboBox96, ComboBox95, ComboBox94, ComboBox156, CheckBox13}
+            Case 11
+                Return New Control() {ComboBox107, ComboBox106, ComboBox105, ComboBox104, ComboBox103, ComboBox102, ComboBox101, ComboBox155, CheckBox12}
+            Case 12
+                Return New Control() {ComboBox114, ComboBox113, ComboBox112, ComboBox111, ComboBox110, ComboBox109, ComboBox108, ComboBox154, CheckBox11}
+            Case 13
+                Return New Control() {ComboBox121, ComboBox120, ComboBox119, ComboBox118, ComboBox117, ComboBox116, ComboBox115, ComboBox161, CheckBox18}
+            Case 14
+                Return New Control() {ComboBox128, ComboBox127, ComboBox126, ComboBox125, ComboBox124, ComboBox123, ComboBox122, ComboBox160, CheckBox17}
+            Case 15
+                Return New Control() {ComboBox135, ComboBox134, ComboBox133, ComboBox132, ComboBox131, ComboBox130, ComboBox129, ComboBox159, CheckBox16}
+            Case Else
+                Return New Control() {ComboBox143, ComboBox142, ComboBox141, ComboBox140, ComboBox139, ComboBox138, ComboBox137, ComboBox158, CheckBox15}
+        End Select
+    End Function
 
 End Class

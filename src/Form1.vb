@@ -40,6 +40,76 @@ Partial Public Class Form1
         InitializeComponent()
     End Sub
 
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        'the program's folder, without a closing backslash
+        StartUpPath = My.Application.Info.DirectoryPath
+        'evaluation version: Timer7 ends the program ten minutes from now
+        Eval_Mode = True
+        Eval_Time = Now
+
+        'fill the lists the designer leaves empty
+        Dim bets(250), percents(100), intervals(59) As Object
+        For i As Integer = 0 To 250
+            bets(i) = CStr(i)
+            If i <= 100 Then percents(i) = CStr(i)
+            If i < 60 Then intervals(i) = CStr(i + 1)
+        Next
+        Dim audioFiles As New List(Of Object)
+        audioFiles.Add("")
+        For Each audioFile As String In IO.Directory.GetFiles(StartUpPath & "\resources\custom_audio_events")
+            audioFiles.Add(IO.Path.GetFileName(audioFile))
+        Next
+        For position As Integer = 1 To 16
+            Dim boxes() As Control = PayLineBoxes(position)
+            For i As Integer = 3 To 5
+                CType(boxes(i), ComboBox).Items.AddRange(bets)
+            Next
+            CType(boxes(6), ComboBox).Items.AddRange(percents)
+            CType(boxes(7), ComboBox).Items.AddRange(audioFiles.ToArray())
+        Next
+        For Each box As ComboBox In ItemAudioBoxes()
+            box.Items.AddRange(audioFiles.ToArray())
+        Next
+        ComboBox144.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
+        ComboBox145.Items.AddRange(intervals)
+
+        LoadSettings()
+        BuildReels()
+        recalc_lines()
+
+        'the licence agreement stays up, and play locked, until Button33 or Button34
+        Panel8.Left = 167
+        Panel8.Top = 160
+        Panel8.Visible = True
+        Panel8.BringToFront()
+        LockFunctions = True
+
+        If SimulationMode Then
+            Label7.Text = SimulationCredits
+        Else
+            Label7.Text = MyTotalCredits
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Resizes each reel array to hold each item number as many times as the reel's count says.
+    ''' </summary>
+    Private Sub BuildReels()
+        Reel1Array = ReelStops(ReelCountBoxes(1))
+        Reel2Array = ReelStops(ReelCountBoxes(2))
+        Reel3Array = ReelStops(ReelCountBoxes(3))
+    End Sub
+
+    Private Function ReelStops(ByVal counts() As ComboBox) As Integer()
+        Dim stops As New List(Of Integer)
+        For item As Integer = 0 To 9
+            For i As Integer = 1 To Val(counts(item).Text)
+                stops.Add(item)
+            Next
+        Next
+        Return stops.ToArray()
+    End Function
+
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try

@@ -32,8 +32,8 @@ Public Module TestForm
         End Using
     End Function
 
-    Public Function Start() As MyLucky7.Form1
-        FreshDatabase()
+    Public Function Start(Optional ByVal fresh As Boolean = True) As MyLucky7.Form1
+        If fresh Then FreshDatabase()
         Dim app As New MyLucky7.My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)
         Dim form As MyLucky7.Form1 = app.GetType().GetProperty("MainForm", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(app, Nothing)
@@ -41,6 +41,22 @@ Public Module TestForm
         Application.DoEvents()
         Return form
     End Function
+
+    ''' <summary>Runs a handler of the form, closing the message box it shows.</summary>
+    Public Sub RunClosingMessages(ByVal form As Object, ByVal name As String)
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    For Each other As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+                                        If other IsNot form Then other.Close()
+                                    Next
+                                End Sub
+        closer.Start()
+        Try
+            Run(form, name, form, EventArgs.Empty)
+        Finally
+            closer.Dispose()
+        End Try
+    End Sub
 
     Public Function GetField(ByVal form As Object, ByVal name As String) As Object
         Return FieldOf(form, name).GetValue(form)
