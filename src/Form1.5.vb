@@ -73,6 +73,68 @@ Partial Public Class Form1
         End If
     End Sub
 
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        AdminLogin()
+    End Sub
+
+    ''' <summary>
+    ''' The login key of the password panel. With the admin screens closed it checks the password and
+    ''' opens them; with them open (Button4) it stores the typed text as the new password.
+    ''' </summary>
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        Dim objconnection As New System.Data.OleDb.OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
+        objconnection.Open()
+        Dim objcommand As New System.Data.OleDb.OleDbCommand
+        objcommand.Connection = objconnection
+
+        If TabControl1.Visible Then
+            'save the new admin password
+            objcommand.CommandText = "UPDATE settings SET admin_password=? WHERE id=1"
+            objcommand.Parameters.AddWithValue("@admin_password", PasswordField.Text)
+            objcommand.ExecuteNonQuery()
+            objconnection.Close()
+            Panel6.Visible = False
+            Panel6.Enabled = False
+            Exit Sub
+        End If
+
+        objcommand.CommandText = "SELECT admin_password FROM settings WHERE id=1"
+        Dim password As String = objcommand.ExecuteScalar() & ""
+        objconnection.Close()
+        If PasswordField.Text <> password Then
+            'refused: the field is cleared and the admin screens stay shut
+            PasswordField.Text = ""
+            Exit Sub
+        End If
+
+        Panel6.Visible = False
+        Panel6.Enabled = False
+        'the admin screens show what is stored, not what was left unsaved
+        LoadSettings()
+        Panel5.Left = 0
+        Panel5.Top = 0
+        Panel5.Visible = True
+        Panel5.BringToFront()
+        TabControl1.Visible = True
+        TabControl1.Enabled = True
+        TabControl1.BringToFront()
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        'the password panel takes the new password; Button8 stores it
+        PasswordField.Text = ""
+        Panel6.Top = 175
+        Panel6.Left = 198
+        Panel6.Enabled = True
+        Panel6.Visible = True
+        Panel6.BringToFront()
+    End Sub
+
+    Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.F2 Then
+            AdminLogin()
+        End If
+    End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         'cancel Password Form function hide form

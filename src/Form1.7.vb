@@ -79,6 +79,14 @@ Partial Public Class Form1
 
 
     End Sub
+    Private Sub PayLine_Changed(ByVal sender As Object, ByVal e As EventArgs)
+        'each reel's total of stops, then every line's probability
+        Label33.Text = ReelStopCount(ReelCountBoxes(1))
+        Label34.Text = ReelStopCount(ReelCountBoxes(2))
+        Label35.Text = ReelStopCount(ReelCountBoxes(3))
+        recalc_lines()
+    End Sub
+
     ''' <summary>
     ''' The chance that one spin shows the pay line: each reel's share of stops that hold its item,
     ''' multiplied over the three reels, as the text the Probability labels show.
@@ -89,14 +97,17 @@ Partial Public Class Form1
     End Function
 
     Private Function ReelChance(ByVal counts() As ComboBox, ByVal item As String) As Double
-        Dim total As Integer
-        For Each count As ComboBox In counts
-            total += Val(count.Text)
-        Next
+        Dim total As Integer = ReelStopCount(counts)
         'any matches every stop; "-" is the blank item 0
         If item = "any" Then Return 1
         If total = 0 Then Return 0
         Return Val(counts(CInt(Val(item))).Text) / total
+    End Function
+
+    Private Function ReelStopCount(ByVal counts() As ComboBox) As Integer
+        For Each count As ComboBox In counts
+            ReelStopCount += Val(count.Text)
+        Next
     End Function
 
     ''' <summary>

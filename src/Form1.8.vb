@@ -320,4 +320,93 @@ Partial Public Class Form1
 
         End Try
     End Sub
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        Try
+            TestAudio.[Stop]()
+            TestAudio.Dispose()
+            TestAudio = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            TestAudio = New Audio(Me.StartUpPath & "\resources\custom_audio_events\" & Me.ComboBox146.Text, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        Try
+            TestAudio.[Stop]()
+            TestAudio.Dispose()
+            TestAudio = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            TestAudio = New Audio(Me.StartUpPath & "\resources\custom_audio_events\" & Me.ComboBox147.Text, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        Try
+            TestAudio.[Stop]()
+            TestAudio.Dispose()
+            TestAudio = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            TestAudio = New Audio(Me.StartUpPath & "\resources\custom_audio_events\" & Me.ComboBox148.Text, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        Try
+            TestAudio.[Stop]()
+            TestAudio.Dispose()
+            TestAudio = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            TestAudio = New Audio(Me.StartUpPath & "\resources\custom_audio_events\" & Me.ComboBox149.Text, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
+        Try
+            TestAudio.[Stop]()
+            TestAudio.Dispose()
+            TestAudio = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            TestAudio = New Audio(Me.StartUpPath & "\resources\custom_audio_events\" & Me.ComboBox153.Text, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+        Try
+            TestAudio.[Stop]()
+            TestAudio.Dispose()
+            TestAudio = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            TestAudio = New Audio(Me.StartUpPath & "\resources\custom_audio_events\" & Me.ComboBox152.Text, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
 End Class

@@ -75,7 +75,19 @@ Partial Public Class Form1
 
         LoadSettings()
         BuildReels()
-        recalc_lines()
+        'the probabilities follow every change of a reel count or a pay-line item
+        For reel As Integer = 1 To 3
+            For Each box As ComboBox In ReelCountBoxes(reel)
+                AddHandler box.SelectedIndexChanged, AddressOf PayLine_Changed
+            Next
+        Next
+        For position As Integer = 1 To 16
+            For i As Integer = 0 To 2
+                AddHandler CType(PayLineBoxes(position)(i), ComboBox).SelectedIndexChanged, AddressOf PayLine_Changed
+            Next
+        Next
+        PayLine_Changed(Me, EventArgs.Empty)
+        KeyPreview = True
 
         'the licence agreement stays up, and play locked, until Button33 or Button34
         Panel8.Left = 167
