@@ -133,7 +133,26 @@ Partial Public Class Form1
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F2 Then
             AdminLogin()
+            Exit Sub
         End If
+        'the play keys, disabled during reel spins
+        If Not KeyboardButtons Or Not PlayAllowed() Then Exit Sub
+        Select Case e.KeyCode
+            Case Keys.Space
+                PlayMax()
+            Case Keys.B
+                BetOne()
+            Case Keys.S
+                Spin()
+            Case Keys.C
+                InsertCoin()
+            Case Keys.Q
+                CashOut()
+            Case Else
+                Exit Sub
+        End Select
+        'a focused button does not take the key as a click as well
+        e.SuppressKeyPress = True
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click

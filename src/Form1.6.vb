@@ -1489,6 +1489,8 @@ Partial Public Class Form1
         Next
 
         MyTotalCredits = objreader("credits")
+        Spins = objreader("spins")
+        TotalKitty = objreader("total_kitty")
         TextBox16.Text = objreader("total_hopper") & ""
         TextBox23.Text = objreader("threshold_low") & ""
         threshold_low = Val(TextBox23.Text)
@@ -1570,6 +1572,93 @@ Partial Public Class Form1
             CType(boxes(8), CheckBox).Checked = objreader("stop_play")
         End While
         objreader.Close()
+        objconnection.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Checks the pay_chart lines in position order against the three items and pays the first that
+    ''' matches: its bet1, bet2 or bet3 by the bet, plus its percent_of_kitty of the kitty. A line with
+    ''' stop_play locks play and counts the win as jackpot credits instead.
+    ''' </summary>
+    Private Sub PayWinner(ByVal item1 As Integer, ByVal item2 As Integer, ByVal item3 As Integer)
+        Dim objconnection As New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
+        objconnection.Open()
+        Dim objcommand As New OleDbCommand("SELECT * FROM pay_chart WHERE position BETWEEN 1 AND 16 ORDER BY position", objconnection)
+        Dim objreader As OleDbDataReader = objcommand.ExecuteReader()
+        Dim position, paid As Integer
+        Dim audio As String = ""
+        Dim stopPlay As Boolean
+        While objreader.Read()
+            If ItemMatches(objreader("item1"), item1) And ItemMatches(objreader("item2"), item2) And ItemMatches(objreader("item3"), item3) Then
+                position = objreader("position")
+                paid = objreader("bet" & Bet)
+                'the win draws its share of the kitty
+                Dim kittyPaid As Integer = TotalKitty * objreader("percent_of_kitty") \ 100
+                TotalKitty -= kittyPaid
+                paid += kittyPaid
+                audio = objreader("special_audio") & ""
+                stopPlay = objreader("stop_play")
+                Exit While
+            End If
+        End While
+        objreader.Close()
+
+        If position > 0 And Not SimulationMode Then
+            objcommand.CommandText = "UPDATE pay_chart SET times_hit=times_hit+1, last_date_hit=? WHERE position=?"
+            objcommand.Parameters.AddWithValue("@last_date_hit", Now)
+            objcommand.Parameters.AddWithValue("@position", position)
+            objcommand.ExecuteNonQuery()
+            objcommand.Parameters.Clear()
+        End If
+        If LogResults And Not SimulationMode Then
+            objcommand.CommandText = "INSERT INTO kitty_log (kitty_date, total_kitty) VALUES (?, ?)"
+            objcommand.Parameters.AddWithValue("@kitty_date", Now)
+            objcommand.Parameters.AddWithValue("@total_kitty", TotalKitty)
+            objcommand.ExecuteNonQuery()
+            objcommand.Parameters.Clear()
+        End If
+        objconnection.Close()
+
+        If position = 0 Then Exit Sub
+        Label9.Text = paid
+        PlaySound(Bling, "audio\bling.wav")
+        If audio <> "" Then PlaySound(CustomAudioSelected, "custom_audio_events\" & audio)
+        If LogResults And Not SimulationMode Then
+            ListBox1.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") Pay Line " & position & " Won: " & paid)
+        End If
+        If stopPlay And Not SimulationMode Then
+            'game play stays locked until Button36 on the PlayLock tab
+            PlayLocked = True
+            JackpotCredits += paid
+            Label123.Text = JackpotCredits
+            Button36.Enabled = True
+            Label120.Visible = True
+            Label120.BringToFront()
+        ElseIf ImmediatePay And Not SimulationMode Then
+            PayOut(paid)
+        Else
+            Credits += paid
+        End If
+    End Sub
+
+    'a pay-line item matches a reel's item: -1 (any) matches every item
+    Private Function ItemMatches(ByVal lineItem As Integer, ByVal item As Integer) As Boolean
+        Return lineItem = -1 Or lineItem = item
+    End Function
+
+    ''' <summary>
+    ''' Keeps the credits (with any bet not yet spun), the spins and the kitty in the settings row.
+    ''' Simulation stores nothing.
+    ''' </summary>
+    Private Sub SaveCredits()
+        If SimulationMode Then Exit Sub
+        Dim objconnection As New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
+        objconnection.Open()
+        Dim objcommand As New OleDbCommand("UPDATE settings SET credits=?, spins=?, total_kitty=? WHERE id=1", objconnection)
+        objcommand.Parameters.AddWithValue("@credits", MyTotalCredits + Bet)
+        objcommand.Parameters.AddWithValue("@spins", Spins)
+        objcommand.Parameters.AddWithValue("@total_kitty", TotalKitty)
+        objcommand.ExecuteNonQuery()
         objconnection.Close()
     End Sub
 

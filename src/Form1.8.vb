@@ -17,6 +17,13 @@ Partial Public Class Form1
     Friend WithEvents ComboBox169 As System.Windows.Forms.ComboBox
 
     ''' <summary>
+    ''' Pays coins out of the hopper.
+    ''' </summary>
+    Private Sub PayOut(ByVal coins As Integer)
+        If LogResults Then ListBox1.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") Paid Out: " & coins)
+    End Sub
+
+    ''' <summary>
     ''' Previews ComboBox151. Every preview handler follows the same two steps, and only the combo
     ''' differs. Button65 pairs with 151, Button66 with 150, and so on, so check the pairing when
     ''' adding or moving a row.

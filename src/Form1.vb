@@ -110,6 +110,15 @@ Partial Public Class Form1
         Reel1Array = ReelStops(ReelCountBoxes(1))
         Reel2Array = ReelStops(ReelCountBoxes(2))
         Reel3Array = ReelStops(ReelCountBoxes(3))
+        PictureBox2.Image = ReelStrip(Reel1Array)
+        PictureBox3.Image = ReelStrip(Reel2Array)
+        PictureBox4.Image = ReelStrip(Reel3Array)
+        ReelStop(0) = 0
+        ReelStop(1) = 0
+        ReelStop(2) = 0
+        PictureBox2.Top = ReelTop(0)
+        PictureBox3.Top = ReelTop(0)
+        PictureBox4.Top = ReelTop(0)
     End Sub
 
     Private Function ReelStops(ByVal counts() As ComboBox) As Integer()
@@ -121,6 +130,215 @@ Partial Public Class Form1
         Next
         Return stops.ToArray()
     End Function
+
+    'play
+    Dim Bet As Integer
+    Dim Spins As Integer
+    Dim TotalKitty As Integer
+    Dim JackpotCredits As Integer
+    Dim PlayLocked As Boolean
+    Dim Spinning As Boolean
+    Dim ReelStop(2) As Integer 'the stop each reel lands on, an index into its reel array
+    Dim ReelTicks(2) As Integer 'timer ticks left before each reel stops
+    Dim Dice As New Random
+
+    ''' <summary>
+    ''' The balance play works on: SimulationCredits in simulation mode, else MyTotalCredits. Label7
+    ''' shows it.
+    ''' </summary>
+    Private Property Credits() As Integer
+        Get
+            If SimulationMode Then Return SimulationCredits
+            Return MyTotalCredits
+        End Get
+        Set(ByVal value As Integer)
+            If SimulationMode Then
+                SimulationCredits = value
+            Else
+                MyTotalCredits = value
+            End If
+            Label7.Text = value
+        End Set
+    End Property
+
+    'keys and play buttons act only between spins, with the functions and the game unlocked
+    Private Function PlayAllowed() As Boolean
+        Return Not Spinning And Not LockFunctions And Not PlayLocked
+    End Function
+
+    Private Sub InsertCoin()
+        Credits += 1
+        PlaySound(ShortBeep, "audio\beep.wav")
+        SaveCredits()
+    End Sub
+
+    Private Sub BetOne()
+        If Bet < 3 And Credits > 0 Then
+            Credits -= 1
+            Bet += 1
+            Label6.Text = Bet
+            PlaySound(ShortBeep, "audio\beep.wav")
+        End If
+    End Sub
+
+    Private Sub PlayMax()
+        Do While Bet < 3 And Credits > 0
+            BetOne()
+        Loop
+        Spin()
+    End Sub
+
+    Private Sub CashOut()
+        Dim coins As Integer = Credits
+        If coins = 0 Then Exit Sub
+        Credits = 0
+        SaveCredits()
+        PlaySound(PayOutMed, "audio\payout.wav")
+        PayOut(coins)
+    End Sub
+
+    ''' <summary>
+    ''' Starts the three reels on stops drawn at random from the reel arrays. Each reel runs SpinBy
+    ''' ticks of its timer before it stops; Simulation Express shows the stops at once.
+    ''' </summary>
+    Private Sub Spin()
+        If Bet = 0 Or Spinning Then Exit Sub
+        Spinning = True
+        Label9.Text = 0
+        'the bets feed the kitty
+        TotalKitty += Bet
+        For reel As Integer = 0 To 2
+            ReelStop(reel) = Dice.Next(ReelArray(reel).Length)
+            ReelTicks(reel) = SpinBy
+        Next
+        If SimulationExpressMode Then
+            PictureBox2.Top = ReelTop(ReelStop(0))
+            PictureBox3.Top = ReelTop(ReelStop(1))
+            PictureBox4.Top = ReelTop(ReelStop(2))
+            ReelsStopped()
+            Exit Sub
+        End If
+        PlaySound(Reel1SpinSound, "audio\spin.wav")
+        PlaySound(Reel2SpinSound, "audio\spin.wav")
+        PlaySound(Reel3SpinSound, "audio\spin.wav")
+        Timer1.Start()
+        Timer2.Start()
+        Timer3.Start()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If OnScreenButtons And PlayAllowed() Then CashOut()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If OnScreenButtons And PlayAllowed() Then BetOne()
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If OnScreenButtons And PlayAllowed() Then PlayMax()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If OnScreenButtons And PlayAllowed() Then Spin()
+    End Sub
+
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
+        'reset the jackpot credits and unlock game play
+        JackpotCredits = 0
+        Label123.Text = 0
+        PlayLocked = False
+        Label120.Visible = False
+        Button36.Enabled = False
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
+        TurnReel(0, Timer1, PictureBox2, Reel1StopSound, ReelStop1)
+    End Sub
+
+    Private Sub Timer2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer2.Tick
+        TurnReel(1, Timer2, PictureBox3, Reel2StopSound, ReelStop2)
+    End Sub
+
+    Private Sub Timer3_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer3.Tick
+        TurnReel(2, Timer3, PictureBox4, Reel3StopSound, ReelStop3)
+    End Sub
+
+    Private Sub TurnReel(ByVal reel As Integer, ByVal timer As Timer, ByVal picture As PictureBox, ByRef stopSound As Audio, ByRef itemSound As Audio)
+        ReelTicks(reel) -= 1
+        If ReelTicks(reel) > 0 Then
+            picture.Top -= 50
+            'past the last stop the strip starts again from the first
+            If picture.Top < ReelTop(ReelArray(reel).Length) Then picture.Top += ReelArray(reel).Length * 200
+            Exit Sub
+        End If
+        timer.Stop()
+        picture.Top = ReelTop(ReelStop(reel))
+        PlaySound(stopSound, "audio\stop.wav")
+        'an item with its own audio (Reel Setup) plays it when it lands
+        Dim item As Integer = ReelArray(reel)(ReelStop(reel))
+        If item > 0 Then PlaySound(itemSound, "custom_audio_events\" & ItemAudioBoxes()(item - 1).Text)
+        If Not (Timer1.Enabled Or Timer2.Enabled Or Timer3.Enabled) Then ReelsStopped()
+    End Sub
+
+    Private Sub ReelsStopped()
+        Spinning = False
+        Spins += 1
+        PayWinner(ReelArray(0)(ReelStop(0)), ReelArray(1)(ReelStop(1)), ReelArray(2)(ReelStop(2)))
+        Bet = 0
+        Label6.Text = 0
+        SaveCredits()
+    End Sub
+
+    Private Function ReelArray(ByVal reel As Integer) As Integer()
+        Select Case reel
+            Case 0
+                Return Reel1Array
+            Case 1
+                Return Reel2Array
+            Case Else
+                Return Reel3Array
+        End Select
+    End Function
+
+    'the strip's Top that puts the middle of a stop's cell on the pay line (Panel4)
+    Private Function ReelTop(ByVal reelStop As Integer) As Integer
+        Return Panel4.Top + Panel4.Height \ 2 - Panel1.Top - 100 - (reelStop + 1) * 200
+    End Function
+
+    ''' <summary>
+    ''' The strip a reel's picture box scrolls: one 250 x 200 cell a stop, the last stop again above
+    ''' the first and the first two again below the last. The reel art is missing, so each cell is
+    ''' plain, with its item number; the blank item 0 is empty.
+    ''' </summary>
+    Private Function ReelStrip(ByVal stops() As Integer) As Bitmap
+        Dim strip As New Bitmap(250, (stops.Length + 3) * 200)
+        Dim centred As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+        Using g As Graphics = Graphics.FromImage(strip), numbers As New Font("Microsoft Sans Serif", 72, FontStyle.Bold)
+            g.Clear(Color.White)
+            For cell As Integer = 0 To stops.Length + 2
+                Dim item As Integer = stops((cell + stops.Length - 1) Mod stops.Length)
+                g.DrawRectangle(Pens.Silver, 0, cell * 200, 249, 199)
+                If item > 0 Then g.DrawString(CStr(item), numbers, Brushes.Black, New RectangleF(0, cell * 200, 250, 200), centred)
+            Next
+        End Using
+        Return strip
+    End Function
+
+    Private Sub PlaySound(ByRef sound As Audio, ByVal file As String)
+        If SimulationExpressMode Then Exit Sub
+        Try
+            sound.[Stop]()
+            sound.Dispose()
+            sound = Nothing
+        Catch ex As Exception
+
+        End Try
+        Try
+            sound = New Audio(StartUpPath & "\resources\" & file, True)
+        Catch ex As Exception
+
+        End Try
+    End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
