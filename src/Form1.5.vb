@@ -345,6 +345,61 @@ Partial Public Class Form1
 
     End Sub
 
+    'the simulation run that Timer4 plays
+    Dim SimulationRunning As Boolean
+    Dim SimulationSpins, SimulationWins, SimulationPaid, SimulationBet, SimulationHigh, SimulationLow As Integer
+
+    ''' <summary>
+    ''' One simulated spin a tick, at bet max on SimulationCredits, with coins put in as needed.
+    ''' Clicking the configuration icon between spins (AdminLogin) ends the run.
+    ''' </summary>
+    Private Sub Timer4_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer4.Tick
+        If LockFunctions Then
+            Timer4.Enabled = False
+            SimulationRunning = False
+            Exit Sub
+        End If
+        If Spinning Then Exit Sub
+        If Not SimulationRunning Then
+            SimulationRunning = True
+            SimulationSpins = 0
+            SimulationWins = 0
+            SimulationPaid = 0
+            SimulationBet = 0
+            SimulationHigh = SimulationCredits
+            SimulationLow = SimulationCredits
+        End If
+        Do While Credits < 3
+            Credits += 1
+        Loop
+        PlayMax()
+    End Sub
+
+    Private Sub SimulationResult(ByVal betPlaced As Integer, ByVal paid As Integer)
+        SimulationSpins += 1
+        SimulationBet += betPlaced
+        SimulationPaid += paid
+        If paid > 0 Then SimulationWins += 1
+        SimulationHigh = Math.Max(SimulationHigh, SimulationCredits)
+        SimulationLow = Math.Min(SimulationLow, SimulationCredits)
+        Label1.Text = "Spins: " & SimulationSpins & " / *"
+        Label115.Text = "Wins: " & SimulationWins & " (" & Format(SimulationWins / SimulationSpins * 100, "0.0") & "%)"
+        Label116.Text = "Paid/Bet: " & SimulationPaid & " / " & SimulationBet
+        Label113.Text = "Pay-Out: " & Format(SimulationPaid / SimulationBet * 100, "0.0") & "%"
+        Label2.Text = "Highest Credits: " & SimulationHigh
+        Label3.Text = "Lowest Credits: " & SimulationLow
+        'the System Status tab shows the last run
+        Label125.Text = Format(SimulationPaid / SimulationBet * 100, "0.0") & "%"
+        Label118.Text = Format(SimulationWins / SimulationSpins * 100, "0.0") & "%"
+        Label124.Text = "Pay Back%" & vbCrLf & "Simulated " & SimulationSpins & " Spins, on " & Format(Now, "MM/dd/yyyy")
+        Label127.Text = "Win%" & vbCrLf & "Simulated " & SimulationSpins & " Spins, on " & Format(Now, "MM/dd/yyyy")
+    End Sub
+
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
+        'pause or go on with the simulation
+        Timer4.Enabled = Not Timer4.Enabled
+    End Sub
+
     Private Sub Button64_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button64.Click
         ' Ends the whole application, not just this form.
         Application.Exit()

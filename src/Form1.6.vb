@@ -1578,9 +1578,9 @@ Partial Public Class Form1
     ''' <summary>
     ''' Checks the pay_chart lines in position order against the three items and pays the first that
     ''' matches: its bet1, bet2 or bet3 by the bet, plus its percent_of_kitty of the kitty. A line with
-    ''' stop_play locks play and counts the win as jackpot credits instead.
+    ''' stop_play locks play and counts the win as jackpot credits instead. Returns what the line paid.
     ''' </summary>
-    Private Sub PayWinner(ByVal item1 As Integer, ByVal item2 As Integer, ByVal item3 As Integer)
+    Private Function PayWinner(ByVal item1 As Integer, ByVal item2 As Integer, ByVal item3 As Integer) As Integer
         Dim objconnection As New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
         objconnection.Open()
         Dim objcommand As New OleDbCommand("SELECT * FROM pay_chart WHERE position BETWEEN 1 AND 16 ORDER BY position", objconnection)
@@ -1619,7 +1619,7 @@ Partial Public Class Form1
         End If
         objconnection.Close()
 
-        If position = 0 Then Exit Sub
+        If position = 0 Then Return 0
         Label9.Text = paid
         PlaySound(Bling, "audio\bling.wav")
         If audio <> "" Then PlaySound(CustomAudioSelected, "custom_audio_events\" & audio)
@@ -1639,7 +1639,8 @@ Partial Public Class Form1
         Else
             Credits += paid
         End If
-    End Sub
+        Return paid
+    End Function
 
     'a pay-line item matches a reel's item: -1 (any) matches every item
     Private Function ItemMatches(ByVal lineItem As Integer, ByVal item As Integer) As Boolean

@@ -199,7 +199,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Starts the three reels on stops drawn at random from the reel arrays. Each reel runs SpinBy
-    ''' ticks of its timer before it stops; Simulation Express shows the stops at once.
+    ''' ticks of its timer before it stops; Simulation Express leaves the reels still.
     ''' </summary>
     Private Sub Spin()
         If Bet = 0 Or Spinning Then Exit Sub
@@ -212,9 +212,7 @@ Partial Public Class Form1
             ReelTicks(reel) = SpinBy
         Next
         If SimulationExpressMode Then
-            PictureBox2.Top = ReelTop(ReelStop(0))
-            PictureBox3.Top = ReelTop(ReelStop(1))
-            PictureBox4.Top = ReelTop(ReelStop(2))
+            'the reels stay still
             ReelsStopped()
             Exit Sub
         End If
@@ -283,7 +281,8 @@ Partial Public Class Form1
     Private Sub ReelsStopped()
         Spinning = False
         Spins += 1
-        PayWinner(ReelArray(0)(ReelStop(0)), ReelArray(1)(ReelStop(1)), ReelArray(2)(ReelStop(2)))
+        Dim paid As Integer = PayWinner(ReelArray(0)(ReelStop(0)), ReelArray(1)(ReelStop(1)), ReelArray(2)(ReelStop(2)))
+        If SimulationMode Then SimulationResult(Bet, paid)
         Bet = 0
         Label6.Text = 0
         SaveCredits()
