@@ -111,6 +111,7 @@ Partial Public Class Form1
         Panel6.Enabled = False
         'the admin screens show what is stored, not what was left unsaved
         LoadSettings()
+        ShowStatus()
         Panel5.Left = 0
         Panel5.Top = 0
         Panel5.Visible = True

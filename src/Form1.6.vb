@@ -1664,6 +1664,30 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
+    ''' The System Status tab: play mode, logging, hopper, credits and kitty as stored, and the kitty's
+    ''' history from kitty_log in Chart1.
+    ''' </summary>
+    Private Sub ShowStatus()
+        Label71.Text = IIf(LogResults, "On", "Off")
+        Label20.Text = IIf(CheckHeartBeat, "Monitoring On", "Monitoring Off")
+        Label23.Text = TextBox16.Text
+        Label24.Text = MyTotalCredits
+        Label26.Text = TotalKitty
+
+        Dim objconnection As New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
+        objconnection.Open()
+        Dim objcommand As New OleDbCommand("SELECT total_kitty FROM kitty_log ORDER BY kitty_date, id", objconnection)
+        Dim objreader As OleDbDataReader = objcommand.ExecuteReader()
+        Dim kitty As New List(Of Double)
+        While objreader.Read()
+            kitty.Add(objreader("total_kitty"))
+        End While
+        objreader.Close()
+        objconnection.Close()
+        Chart1.Values = kitty.ToArray()
+    End Sub
+
+    ''' <summary>
     ''' Selects the value in a drop-down list box, adding it to the list when the list lacks it.
     ''' </summary>
     Private Sub ShowValue(ByVal box As ComboBox, ByVal value As Object)

@@ -44,6 +44,15 @@ Partial Public Class Form1
         Application.Exit()
     End Sub
 
+    Private Sub PictureBox33_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox33.Click
+        'the latest User Guide, from the vendor's site
+        Try
+            Process.Start("http://www.reelvendor.example")
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
     Private Sub Button35_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button35.Click
         Application.Exit()
     End Sub

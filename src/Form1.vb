@@ -88,6 +88,7 @@ Partial Public Class Form1
         Next
         PayLine_Changed(Me, EventArgs.Empty)
         KeyPreview = True
+        Timer6.Enabled = True
 
         'the licence agreement stays up, and play locked, until Button33 or Button34
         Panel8.Left = 167
@@ -141,6 +142,7 @@ Partial Public Class Form1
     Dim ReelStop(2) As Integer 'the stop each reel lands on, an index into its reel array
     Dim ReelTicks(2) As Integer 'timer ticks left before each reel stops
     Dim Dice As New Random
+    Dim LastPlay As Date = Now
 
     ''' <summary>
     ''' The balance play works on: SimulationCredits in simulation mode, else MyTotalCredits. Label7
@@ -158,6 +160,9 @@ Partial Public Class Form1
                 MyTotalCredits = value
             End If
             Label7.Text = value
+            'play is going on: no idle nag
+            LastPlay = Now
+            Label112.Visible = False
         End Set
     End Property
 
@@ -247,6 +252,15 @@ Partial Public Class Form1
         PlayLocked = False
         Label120.Visible = False
         Button36.Enabled = False
+    End Sub
+
+    Private Sub Timer6_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer6.Tick
+        'idle nag: once play has stood still for a while, the message and its sound, until play goes on
+        If Not Use_Nag Or LockFunctions Or PlayLocked Or Spinning Or SimulationMode Or Label112.Visible Then Exit Sub
+        If DateDiff("s", LastPlay, Now) < 10 Then Exit Sub
+        Label112.Visible = True
+        Label112.BringToFront()
+        PlaySound(Ahooga, "audio\ahooga.wav")
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer1.Tick
