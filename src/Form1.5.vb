@@ -132,6 +132,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Form1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        'while the admin screens are open the keys are theirs
+        If TabControl1.Visible Then Exit Sub
         If e.KeyCode = Keys.F2 Then
             AdminLogin()
             Exit Sub

@@ -4,12 +4,6 @@ Public Class AdminTests
         Return form.TabControl1.Visible And form.TabControl1.Enabled
     End Function
 
-    Private Shared Function Agreed() As MyLucky7.Form1
-        Dim form = TestForm.Start()
-        form.Button33.PerformClick()
-        Return form
-    End Function
-
     Private Shared Sub Type(ByVal form As MyLucky7.Form1, ByVal text As String)
         form.Button22.PerformClick()
         For Each key As Char In text
@@ -21,7 +15,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub TheIconAndF2OpenTheKeypadAndOnlyTheStoredPasswordLogsIn()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             form.Button6.PerformClick()
             Assert.True(form.Panel6.Visible)
@@ -45,7 +39,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub AChangedPasswordIsTheOneThatWorksNext()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             form.Button6.PerformClick()
             Run(form, "Button8_Click", form, EventArgs.Empty)
@@ -69,7 +63,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub ReopeningTheAdminScreensShowsTheSavedValuesNotTheUnsavedOnes()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             form.Button6.PerformClick()
             Run(form, "Button8_Click", form, EventArgs.Empty)
@@ -111,7 +105,7 @@ Public Class AdminTests
 
     <Fact>
     Public Sub SaveStoresTheHopperComPortOfComboBox144()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             form.ComboBox144.Items.Add("COM9")
             form.ComboBox144.Text = "COM9"

@@ -1,11 +1,5 @@
 Public Class PlayTests
 
-    Private Shared Function Agreed() As MyLucky7.Form1
-        Dim form = TestForm.Start()
-        form.Button33.PerformClick()
-        Return form
-    End Function
-
     Private Shared Sub Press(ByVal form As MyLucky7.Form1, ByVal ParamArray keys() As Keys)
         For Each key In keys
             Run(form, "Form1_KeyDown", form, New KeyEventArgs(key))
@@ -28,7 +22,7 @@ Public Class PlayTests
 
     <Fact>
     Public Sub CoinBetAndSpinPayAsThePayChartSays()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             SetField(form, "SpinBy", 3)
             ForceStops(form, 1, 1, 1)
@@ -64,7 +58,7 @@ Public Class PlayTests
 
     <Fact>
     Public Sub AnyMatchesEveryItemAndTheBlankOnlyItself()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             SetField(form, "Bet", 1)
             For Each stops In {({1, 7, 0, 1}), ({1, 1, 5, 2}), ({9, 2, 0, 2}), ({0, 0, 0, 1}), ({0, 0, 5, 0}), ({7, 1, 1, 0})}
@@ -79,7 +73,7 @@ Public Class PlayTests
 
     <Fact>
     Public Sub EachBetLevelPaysItsOwnColumn()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             For level = 1 To 3
                 SetField(form, "Bet", level)
@@ -93,7 +87,7 @@ Public Class PlayTests
 
     <Fact>
     Public Sub AStopPlayLineLocksUntilPlayLockReset()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Try
             Press(form, Keys.C)
             SetField(form, "Bet", 3)
@@ -151,7 +145,7 @@ Public Class PlayTests
 
     <Fact>
     Public Sub CreditsSurviveARestart()
-        Dim form = Agreed()
+        Dim form = TestForm.StartAgreed()
         Press(form, Keys.C, Keys.C, Keys.C, Keys.B)
         form.Dispose()
         form = TestForm.Start(fresh:=False)

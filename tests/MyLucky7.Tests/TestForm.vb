@@ -58,6 +58,13 @@ Public Module TestForm
         End Try
     End Sub
 
+    ''' <summary>Starts the program and agrees to the licence (Button33).</summary>
+    Public Function StartAgreed() As MyLucky7.Form1
+        Dim form = Start()
+        form.Button33.PerformClick()
+        Return form
+    End Function
+
     Public Function GetField(ByVal form As Object, ByVal name As String) As Object
         Return FieldOf(form, name).GetValue(form)
     End Function
