@@ -385,15 +385,17 @@ Partial Public Class Form1
         If paid > 0 Then SimulationWins += 1
         SimulationHigh = Math.Max(SimulationHigh, SimulationCredits)
         SimulationLow = Math.Min(SimulationLow, SimulationCredits)
+        Dim winPercent As String = Format(SimulationWins / SimulationSpins * 100, "0.0") & "%"
+        Dim payBack As String = Format(SimulationPaid / SimulationBet * 100, "0.0") & "%"
         Label1.Text = "Spins: " & SimulationSpins & " / *"
-        Label115.Text = "Wins: " & SimulationWins & " (" & Format(SimulationWins / SimulationSpins * 100, "0.0") & "%)"
+        Label115.Text = "Wins: " & SimulationWins & " (" & winPercent & ")"
         Label116.Text = "Paid/Bet: " & SimulationPaid & " / " & SimulationBet
-        Label113.Text = "Pay-Out: " & Format(SimulationPaid / SimulationBet * 100, "0.0") & "%"
+        Label113.Text = "Pay-Out: " & payBack
         Label2.Text = "Highest Credits: " & SimulationHigh
         Label3.Text = "Lowest Credits: " & SimulationLow
         'the System Status tab shows the last run
-        Label125.Text = Format(SimulationPaid / SimulationBet * 100, "0.0") & "%"
-        Label118.Text = Format(SimulationWins / SimulationSpins * 100, "0.0") & "%"
+        Label125.Text = payBack
+        Label118.Text = winPercent
         Label124.Text = "Pay Back%" & vbCrLf & "Simulated " & SimulationSpins & " Spins, on " & Format(Now, "MM/dd/yyyy")
         Label127.Text = "Win%" & vbCrLf & "Simulated " & SimulationSpins & " Spins, on " & Format(Now, "MM/dd/yyyy")
     End Sub

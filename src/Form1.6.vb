@@ -1488,7 +1488,8 @@ Partial Public Class Form1
             Next
         Next
 
-        MyTotalCredits = objreader("credits")
+        'the stored credits hold a bet not yet spun, which stays on the bet
+        MyTotalCredits = objreader("credits") - Bet
         Spins = objreader("spins")
         TotalKitty = objreader("total_kitty")
         TextBox16.Text = objreader("total_hopper") & ""

@@ -144,10 +144,19 @@ Public Class PlayTests
     End Sub
 
     <Fact>
-    Public Sub CreditsSurviveARestart()
+    Public Sub CreditsSurviveARestartAndALogin()
         Dim form = TestForm.StartAgreed()
-        Press(form, Keys.C, Keys.C, Keys.C, Keys.B)
-        form.Dispose()
+        Try
+            Press(form, Keys.C, Keys.C, Keys.C, Keys.B)
+            ' the admin screens read the settings again; the bet is not counted twice
+            form.Button6.PerformClick()
+            Run(form, "Button8_Click", form, EventArgs.Empty)
+            Run(form, "Button62_Click_1", form, EventArgs.Empty)
+            Assert.Equal("2", form.Label7.Text)
+            Assert.Equal("1", form.Label6.Text)
+        Finally
+            form.Dispose()
+        End Try
         form = TestForm.Start(fresh:=False)
         Try
             Assert.Equal("3", form.Label7.Text)
