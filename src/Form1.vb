@@ -208,6 +208,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Spin()
         If Bet = 0 Or Spinning Then Exit Sub
+        'a reel set up with no stops at all cannot spin
+        If Reel1Array.Length = 0 Or Reel2Array.Length = 0 Or Reel3Array.Length = 0 Then Exit Sub
         Spinning = True
         Label9.Text = 0
         'the bets feed the kitty
@@ -325,6 +327,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Function ReelStrip(ByVal stops() As Integer) As Bitmap
         Dim strip As New Bitmap(250, (stops.Length + 3) * 200)
+        If stops.Length = 0 Then Return strip
         Dim centred As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
         Using g As Graphics = Graphics.FromImage(strip), numbers As New Font("Microsoft Sans Serif", 72, FontStyle.Bold)
             g.Clear(Color.White)

@@ -164,4 +164,20 @@ Public Class PlayTests
             form.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub AReelWithNoStopsStartsButDoesNotSpin()
+        Dim path = TestForm.FreshDatabase()
+        Query(path, "UPDATE settings SET reel2_number_of_0=0, reel2_number_of_1=0, reel2_number_of_2=0, reel2_number_of_3=0, reel2_number_of_4=0, reel2_number_of_5=0, reel2_number_of_6=0, reel2_number_of_7=0, reel2_number_of_8=0, reel2_number_of_9=0 WHERE id=1")
+        Dim form = TestForm.Start(fresh:=False)
+        Try
+            form.Button33.PerformClick()
+            Press(form, Keys.C, Keys.Space)
+            Assert.False(GetField(form, "Spinning"))
+            Assert.Equal("1", form.Label6.Text)
+            Assert.Equal("0", form.Label7.Text)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
 End Class
