@@ -290,7 +290,8 @@ Partial Public Class Form1
         PlaySound(stopSound, "audio\stop.wav")
         'an item with its own audio (Reel Setup) plays it when it lands
         Dim item As Integer = ReelArray(reel)(ReelStop(reel))
-        If item > 0 Then PlaySound(itemSound, "custom_audio_events\" & ItemAudioBoxes()(item - 1).Text)
+        Dim itemAudioFiles() As String = {Item1Audio, Item2Audio, Item3Audio, Item4Audio, Item5Audio, Item6Audio, Item7Audio, Item8Audio, Item9Audio}
+        If item > 0 Then PlaySound(itemSound, "custom_audio_events\" & itemAudioFiles(item - 1))
         If Not (Timer1.Enabled Or Timer2.Enabled Or Timer3.Enabled) Then ReelsStopped()
     End Sub
 
