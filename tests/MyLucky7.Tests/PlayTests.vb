@@ -13,11 +13,7 @@ Public Class PlayTests
     End Sub
 
     Private Shared Sub WaitForTheReels(ByVal form As MyLucky7.Form1)
-        Dim limit = Now.AddSeconds(20)
-        Do While GetField(form, "Spinning") And Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop
+        Pump(20000, Function() Not GetField(form, "Spinning"))
     End Sub
 
     <Fact>

@@ -1,13 +1,5 @@
 Public Class SimulationTests
 
-    Private Shared Sub Pump(ByVal milliseconds As Integer)
-        Dim limit = Now.AddMilliseconds(milliseconds)
-        Do While Now < limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(5)
-        Loop
-    End Sub
-
     Private Shared Function SpinsRun(ByVal form As MyLucky7.Form1) As Integer
         Return GetField(form, "SimulationSpins")
     End Function

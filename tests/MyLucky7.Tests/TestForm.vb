@@ -65,6 +65,15 @@ Public Module TestForm
         Return form
     End Function
 
+    ''' <summary>Lets the form's timers and events run for the time given, or until done says so.</summary>
+    Public Sub Pump(ByVal milliseconds As Integer, Optional ByVal done As Func(Of Boolean) = Nothing)
+        Dim limit = Now.AddMilliseconds(milliseconds)
+        Do While Now < limit AndAlso (done Is Nothing OrElse Not done())
+            Application.DoEvents()
+            Threading.Thread.Sleep(5)
+        Loop
+    End Sub
+
     Public Function GetField(ByVal form As Object, ByVal name As String) As Object
         Return FieldOf(form, name).GetValue(form)
     End Function
