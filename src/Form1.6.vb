@@ -1464,6 +1464,7 @@ Partial Public Class Form1
         Application.DoEvents()
 
         MessageBox.Show("Your Settings Have Been Saved")
+        Me.Focus()
     End Sub
 
 

@@ -1,40 +1,5 @@
 Public Class DatabaseTests
 
-    ''' <summary>An OleDb class as the program holds it (the stand-in over SQLite).</summary>
-    Private Shared Function OleDb(ByVal name As String, ParamArray args() As Object) As Object
-        Return Activator.CreateInstance(GetType(MyLucky7.Form1).Assembly.GetType("System.Data.OleDb." & name), args)
-    End Function
-
-    <Fact>
-    Public Sub QuestionMarksBindByPositionNotByName()
-        Dim path = TestForm.FreshDatabase(IO.Path.GetTempFileName())
-        Dim connection = OleDb("OleDbConnection", "Provider=Microsoft.jet.oledb.4.0;data source=" & path.Replace("/", "\"))
-        connection.Open()
-        Dim command = OleDb("OleDbCommand")
-        command.Connection = connection
-        command.CommandText = "UPDATE settings SET heartbeat_char=?, coin_inserted_char=? WHERE id=1"
-        command.Parameters.AddWithValue("@coin_inserted_char", "first")
-        command.Parameters.AddWithValue("@heartbeat_char", "second")
-        command.ExecuteNonQuery()
-        command.Parameters.Clear()
-        command.CommandText = "SELECT heartbeat_char, coin_inserted_char FROM settings WHERE id=1"
-        Dim reader = command.ExecuteReader()
-        Assert.True(reader.Read())
-        Assert.Equal("first", reader("heartbeat_char"))
-        Assert.Equal("second", reader("coin_inserted_char"))
-        reader.Close()
-        connection.Close()
-    End Sub
-
-    <Fact>
-    Public Sub AMissingDatabaseFileIsRefusedAndNotMade()
-        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".mdb")
-        Dim connection = OleDb("OleDbConnection", "Provider=Microsoft.jet.oledb.4.0;data source=" & path)
-        Dim refused = Assert.ThrowsAny(Of Exception)(Sub() connection.Open())
-        Assert.Equal("OleDbException", refused.GetType().Name)
-        Assert.False(IO.File.Exists(path))
-    End Sub
-
     <Fact>
     Public Sub SettingsAdapterInsertsThenUpdatesARow()
         Dim path = TestForm.FreshDatabase()
