@@ -1440,6 +1440,8 @@ Partial Public Class Form1
         objconnection.Close()
         'the reels follow the saved counts
         BuildReels()
+        'the hopper board on the saved com port
+        OpenComPort()
 
         TabControl1.Visible = False
         TabControl1.Enabled = False
@@ -1663,6 +1665,28 @@ Partial Public Class Form1
         objcommand.Parameters.AddWithValue("@total_kitty", TotalKitty)
         objcommand.ExecuteNonQuery()
         objconnection.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Changes total_hopper (TextBox16 and the settings row) by the coins given. With logging on, a
+    ''' fall below threshold_low or a rise above threshold_high is logged.
+    ''' </summary>
+    Private Sub ChangeHopper(ByVal coins As Integer)
+        Dim before As Integer = Val(TextBox16.Text)
+        Dim after As Integer = before + coins
+        TextBox16.Text = after
+        Dim objconnection As New OleDbConnection("Provider=Microsoft.jet.oledb.4.0;data source=" & StartUpPath & "\slots.mdb")
+        objconnection.Open()
+        Dim objcommand As New OleDbCommand("UPDATE settings SET total_hopper=? WHERE id=1", objconnection)
+        objcommand.Parameters.AddWithValue("@total_hopper", after)
+        objcommand.ExecuteNonQuery()
+        objconnection.Close()
+        If LogResults And before >= threshold_low And after < threshold_low Then
+            ListBox1.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") Hopper Below Low Threshold: " & after)
+        End If
+        If LogResults And before <= threshold_high And after > threshold_high Then
+            ListBox1.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") Hopper Above High Threshold: " & after)
+        End If
     End Sub
 
     ''' <summary>

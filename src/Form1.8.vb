@@ -21,6 +21,97 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PayOut(ByVal coins As Integer)
         If LogResults Then ListBox1.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") Paid Out: " & coins)
+        'the board is asked for the coins (the count and a carriage return); each coin-ejected
+        'answer pays one of them
+        If SerialPort1.IsOpen Then
+            CoinsToPay += coins
+            SerialPort1.Write(coins & vbCr)
+        End If
+    End Sub
+
+    'the hopper board
+    Dim CoinsToPay As Integer 'coins of the pay-out under way not yet ejected
+    Dim HeartBeatSeconds As Integer 'seconds since the board's last heartbeat
+    Dim HopperCounting As Boolean 'Button63: coins taken go into the hopper, not onto the credits
+
+    ''' <summary>
+    ''' Opens SerialPort1 on the saved com port at 1200,8,N,1 when the com port is enabled, and
+    ''' closes it when it is not. A port that cannot open shows Label4; play goes on by keyboard.
+    ''' </summary>
+    Private Sub OpenComPort()
+        If SerialPort1.IsOpen Then SerialPort1.Close()
+        Label4.Visible = False
+        HeartBeatSeconds = 0
+        If ComPortEnabled = False Then Exit Sub
+        SerialPort1.PortName = WhichComPort
+        SerialPort1.BaudRate = 1200
+        SerialPort1.DataBits = 8
+        SerialPort1.Parity = IO.Ports.Parity.None
+        SerialPort1.StopBits = IO.Ports.StopBits.One
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            Label4.Visible = True
+        End Try
+    End Sub
+
+    Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
+        'this runs on the port's thread: the form changes on its own thread
+        Me.Invoke(New UpdateLabelCallback(AddressOf UpdateLabel), SerialPort1.ReadExisting())
+    End Sub
+
+    ''' <summary>
+    ''' Handles each character from the hopper board, on the form's thread.
+    ''' </summary>
+    Private Sub UpdateLabel(ByVal LabelText As String)
+        For Each received As Char In LabelText
+            If ComLog Then
+                ListBox3.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") " & received)
+                If LockFunctions = False Then Panel9.Visible = True
+            End If
+            Select Case CStr(received)
+                Case CoinAccepted_Char
+                    'coins are taken at any time, even during spins
+                    If HopperCounting Then
+                        ChangeHopper(1)
+                    Else
+                        InsertCoin()
+                    End If
+                Case CoinEjected_Char
+                    If CoinsToPay > 0 Then CoinsToPay -= 1
+                    ChangeHopper(-1)
+                Case HopperError_Char
+                    'the pay-out stops: the coins not yet paid go back onto the credits
+                    Label4.Visible = True
+                    Credits += CoinsToPay
+                    CoinsToPay = 0
+                    SaveCredits()
+                Case Heartbeat_Char
+                    HeartBeatSeconds = 0
+                    Label4.Visible = False
+            End Select
+        Next
+    End Sub
+
+    Private Sub Timer8_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Timer8.Tick
+        'with heartbeat monitoring, a board silent for longer than HeartBeatInterval is off-line
+        If CheckHeartBeat = False Or SerialPort1.IsOpen = False Then Exit Sub
+        HeartBeatSeconds += 1
+        If HeartBeatSeconds > HeartBeatInterval Then Label4.Visible = True
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        PayOut(8)
+    End Sub
+
+    Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
+        'the hopper count tool: on, then off again
+        HopperCounting = Not HopperCounting
+        Button63.Text = IIf(HopperCounting, "End Hopper Count", "Hopper Count Tool")
+    End Sub
+
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+        ListBox3.Items.Clear()
     End Sub
 
     ''' <summary>

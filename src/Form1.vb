@@ -89,6 +89,9 @@ Partial Public Class Form1
         PayLine_Changed(Me, EventArgs.Empty)
         KeyPreview = True
         Timer6.Enabled = True
+        'the hopper board, and its heartbeat monitor
+        OpenComPort()
+        Timer8.Enabled = True
 
         'the licence agreement stays up, and play locked, until Button33 or Button34
         Panel8.Left = 167
