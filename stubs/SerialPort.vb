@@ -50,8 +50,12 @@ Namespace Global.System.IO.Ports
         Public Sub Close()
             If Not IsOpen Then Exit Sub
             reader.Dispose()
-            writer.Dispose()
             reader = Nothing
+            Try
+                writer.Dispose()
+            Catch ex As IOException
+                'a port whose other end has gone closes all the same; what it could not send is lost
+            End Try
             writer = Nothing
         End Sub
 
