@@ -39,7 +39,6 @@ Namespace Global.System.IO.Ports
 
         'a port that is not there, or cannot be opened, throws as the real class does
         Public Sub Open()
-            If IsOpen Then Throw New InvalidOperationException("The port is already open.")
             reader = New FileStream(PortName, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
             writer = New FileStream(PortName, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
             Dim thread As New Threading.Thread(AddressOf Receive)
@@ -60,7 +59,6 @@ Namespace Global.System.IO.Ports
         End Sub
 
         Public Sub Write(ByVal data As String)
-            If Not IsOpen Then Throw New InvalidOperationException("The port is closed.")
             Dim bytes() As Byte = Text.Encoding.ASCII.GetBytes(data)
             writer.Write(bytes, 0, bytes.Length)
             writer.Flush()
