@@ -82,11 +82,13 @@ Namespace Global.System.IO.Ports
                     'the other end went away, or the port was closed
                     Exit Do
                 End Try
-                If count = 0 Or stream IsNot reader Then Exit Do
+                If count = 0 Or Not IsOpen Then Exit Do
                 SyncLock received
                     received.Append(Text.Encoding.ASCII.GetString(buffer, 0, count))
                 End SyncLock
                 RaiseEvent DataReceived(Me, New SerialDataReceivedEventArgs)
+                'a port opened again has a new reader: this thread, blocked in Read until now, stops
+                If stream IsNot reader Then Exit Do
             Loop
         End Sub
 

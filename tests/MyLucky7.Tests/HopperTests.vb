@@ -77,6 +77,9 @@ Public Class HopperTests
             Assert.True(form.Panel9.Visible)
             Run(form, "Button37_Click", form, EventArgs.Empty)
             Assert.Equal(0, form.ListBox3.Items.Count)
+            RunClosingMessages(form, "Button32_Click")
+            Send("C")
+            WaitFor(Function() form.Label7.Text = "2")
         Finally
             form.Dispose()
         End Try
