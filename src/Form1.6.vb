@@ -18,6 +18,8 @@ Partial Public Class Form1
         ' The Jet 4.0 OLE DB provider exists only as a 32-bit component, so the process must run
         ' as 32-bit for Open to succeed. The database file is expected in StartUpPath.
         objconnection.Open()
+        ' A statement that throws still closes the connection below.
+        Try
         ' One command object serves every statement below; only CommandText and the parameter list
         ' change between them.
         Dim objcommand As New OleDbCommand
@@ -1437,7 +1439,9 @@ Partial Public Class Form1
         objcommand.Parameters.Clear()
 
         ' All database work ends here; the steps below only switch the screen back to play.
-        objconnection.Close()
+        Finally
+            objconnection.Close()
+        End Try
         'the reels follow the saved counts
         BuildReels()
         'the hopper board on the saved com port
