@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Imports System.Math
-Imports ChartFX.Lite
+Imports SoftwareFX.ChartFX.Lite
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -325,7 +325,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Closes the admin screens and returns to play, showing the balance for the current mode.
     ''' </summary>
-    Private Sub Button62_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
+    Private Sub Button62_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button62.Click
 
         TabControl1.Visible = False
         TabControl1.Enabled = False

@@ -2,7 +2,7 @@ Imports Microsoft.DirectX.AudioVideoPlayback
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Delegate Sub UpdateLabelCallback(ByVal LabelText As String)
+    Private Delegate Sub BoardCharactersCallback(ByVal characters As String)
     ''' <summary>
     ''' Prefix of every preview path. It must not end in a backslash, because the handlers add one
     ''' before "resources". If it is Nothing, the &amp; operator treats it as an empty string.
@@ -57,14 +57,14 @@ Partial Public Class Form1
 
     Private Sub SerialPort1_DataReceived(ByVal sender As Object, ByVal e As System.IO.Ports.SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         'this runs on the port's thread: the form changes on its own thread
-        Me.Invoke(New UpdateLabelCallback(AddressOf UpdateLabel), SerialPort1.ReadExisting())
+        Me.Invoke(New BoardCharactersCallback(AddressOf HandleBoardCharacters), SerialPort1.ReadExisting())
     End Sub
 
     ''' <summary>
     ''' Handles each character from the hopper board, on the form's thread.
     ''' </summary>
-    Private Sub UpdateLabel(ByVal LabelText As String)
-        For Each received As Char In LabelText
+    Private Sub HandleBoardCharacters(ByVal characters As String)
+        For Each received As Char In characters
             If ComLog Then
                 ListBox3.Items.Add("(" & FormatDateTime(Now, DateFormat.LongTime) & ") " & received)
                 If LockFunctions = False Then Panel9.Visible = True

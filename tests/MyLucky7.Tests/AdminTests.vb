@@ -47,7 +47,7 @@ Public Class AdminTests
             Type(form, "QW12")
             Run(form, "Button8_Click", form, EventArgs.Empty)
             Assert.Equal("QW12", Query(IO.Path.Combine(TestForm.Folder, "slots.mdb"), "SELECT admin_password FROM settings WHERE id=1"))
-            Run(form, "Button62_Click_1", form, EventArgs.Empty)
+            Run(form, "Button62_Click", form, EventArgs.Empty)
 
             form.Button6.PerformClick()
             Type(form, "12345")
@@ -68,7 +68,7 @@ Public Class AdminTests
             form.Button6.PerformClick()
             Run(form, "Button8_Click", form, EventArgs.Empty)
             form.ComboBox1.Text = "9"
-            Run(form, "Button62_Click_1", form, EventArgs.Empty)
+            Run(form, "Button62_Click", form, EventArgs.Empty)
             form.Button6.PerformClick()
             Run(form, "Button8_Click", form, EventArgs.Empty)
             Assert.Equal("5", form.ComboBox1.Text)

@@ -147,7 +147,7 @@ Public Class PlayTests
             ' the admin screens read the settings again; the bet is not counted twice
             form.Button6.PerformClick()
             Run(form, "Button8_Click", form, EventArgs.Empty)
-            Run(form, "Button62_Click_1", form, EventArgs.Empty)
+            Run(form, "Button62_Click", form, EventArgs.Empty)
             Assert.Equal("2", form.Label7.Text)
             Assert.Equal("1", form.Label6.Text)
         Finally

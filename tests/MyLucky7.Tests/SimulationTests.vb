@@ -13,7 +13,7 @@ Public Class SimulationTests
             form.Button33.PerformClick()
             Dim reelTop = form.PictureBox2.Top
             ' leaving the admin screens starts the run
-            Run(form, "Button62_Click_1", form, EventArgs.Empty)
+            Run(form, "Button62_Click", form, EventArgs.Empty)
             Assert.True(form.Panel7.Visible)
             Pump(1500)
             Assert.True(SpinsRun(form) > 5)
